@@ -583,7 +583,7 @@ Partial Class Form1
         '
         Me.ENCONDECOFFToolStripMenuItem1.Name = "ENCONDECOFFToolStripMenuItem1"
         Me.ENCONDECOFFToolStripMenuItem1.Size = New System.Drawing.Size(195, 24)
-        Me.ENCONDECOFFToolStripMenuItem1.Text = "ENC ON/DEC OFF"
+        Me.ENCONDECOFFToolStripMenuItem1.Text = "ENC ON/DEC ON"
         '
         'DuplexToolStripMenuItem
         '

@@ -83,7 +83,7 @@ Partial Class Form1
         Me.ToneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CTCSSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ENCONDECOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ENCONDECOFFToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ENCONDECONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DuplexToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DupOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -562,7 +562,7 @@ Partial Class Form1
         '
         'ToneToolStripMenuItem
         '
-        Me.ToneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CTCSSToolStripMenuItem, Me.ENCONDECOFFToolStripMenuItem, Me.ENCONDECOFFToolStripMenuItem1})
+        Me.ToneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CTCSSToolStripMenuItem, Me.ENCONDECOFFToolStripMenuItem, Me.ENCONDECONToolStripMenuItem})
         Me.ToneToolStripMenuItem.Name = "ToneToolStripMenuItem"
         Me.ToneToolStripMenuItem.Size = New System.Drawing.Size(53, 24)
         Me.ToneToolStripMenuItem.Text = "Tone"
@@ -579,11 +579,11 @@ Partial Class Form1
         Me.ENCONDECOFFToolStripMenuItem.Size = New System.Drawing.Size(195, 24)
         Me.ENCONDECOFFToolStripMenuItem.Text = "ENC ON/DEC OFF"
         '
-        'ENCONDECOFFToolStripMenuItem1
+        'ENCONDECONToolStripMenuItem
         '
-        Me.ENCONDECOFFToolStripMenuItem1.Name = "ENCONDECOFFToolStripMenuItem1"
-        Me.ENCONDECOFFToolStripMenuItem1.Size = New System.Drawing.Size(195, 24)
-        Me.ENCONDECOFFToolStripMenuItem1.Text = "ENC ON/DEC ON"
+        Me.ENCONDECONToolStripMenuItem.Name = "ENCONDECONToolStripMenuItem"
+        Me.ENCONDECONToolStripMenuItem.Size = New System.Drawing.Size(195, 24)
+        Me.ENCONDECONToolStripMenuItem.Text = "ENC ON/DEC ON"
         '
         'DuplexToolStripMenuItem
         '
@@ -757,7 +757,7 @@ Partial Class Form1
     Friend WithEvents FMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FMNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ENCONDECOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ENCONDECOFFToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ENCONDECONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SwapABToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

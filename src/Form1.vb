@@ -520,7 +520,7 @@ Public Class Form1
         Posli_Povel()
     End Sub
 
-    Private Sub ENCONDECOFFToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ENCONDECOFFToolStripMenuItem1.Click
+    Private Sub ENCONDECONToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ENCONDECONToolStripMenuItem.Click
         Povel = "CT01;"
         Posli_Povel()
     End Sub

@@ -62,7 +62,7 @@ Public Class Form1Tests
     Public Sub ToneMenuSendsToneCodes()
         form.CTCSSToolStripMenuItem.PerformClick()
         form.ENCONDECOFFToolStripMenuItem.PerformClick()
-        form.ENCONDECOFFToolStripMenuItem1.PerformClick()
+        form.ENCONDECONToolStripMenuItem.PerformClick()
         Assert.Equal("CT00;CT02;CT01;", radio.Received())
     End Sub
 

@@ -3,7 +3,6 @@ Public Class Form1
     Dim b0, b1, b2, b3, b4, b5, b6, b7, b8, b9 As Byte
     Dim colapse As Byte
     Dim Povel As String
-    Dim br1 As Integer
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Every caller of Posli_Povel assigns Povel first, so this starting value is never sent as
         ' it stands.
@@ -42,8 +41,7 @@ Public Class Form1
         SerialPort1.PortName = TextBox3.Text
         ' The String to Integer conversion is implicit and throws InvalidCastException on
         ' non-numeric text. A baud rate of zero or less is rejected by the BaudRate setter.
-        br1 = TextBox4.Text
-        SerialPort1.BaudRate = br1
+        SerialPort1.BaudRate = TextBox4.Text
         SerialPort1.Close()
     End Sub
 
